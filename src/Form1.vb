@@ -4,10 +4,10 @@ Public Class Form1
     End Structure
 
     Structure TagStruct
-        Dim Address As String
-        Dim Symbol As String
-        Dim Description As String
-        Dim Type As String
+        Property Address As String
+        Property Symbol As String
+        Property Description As String
+        Property Type As String
     End Structure
     ''' <summary>
     ''' Upper bound 10 gives eleven controllers, indices 0 to 10.
@@ -23,6 +23,7 @@ Public Class Form1
         ActivePLC = 1
         DataGridView1.DataSource = PLC(ActivePLC).Tags
         DataGridView1.Update()
+        DataGridView1.AutoResizeColumns()
     End Sub
 
 
